@@ -1,6 +1,9 @@
 Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    Private job As Integer
+    Private job1 As Integer
+
     Public Sub New()
         MyBase.New()
 
@@ -182,6 +185,9 @@ Public Class Form1
     End Sub
 
     Private Sub ExpCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExpCalc.Click
+        Dim war, whm, rdm, pld, bst, rng, nin, smn, cor, mnk, blm, thf, drk, brd, sam, drg, blu, pup, sch, dnc, mer As Integer
+        Dim war1, whm1, rdm1, pld1, bst1, rng1, nin1, smn1, cor1, mnk1, blm1, thf1, drk1, brd1, sam1, drg1, blu1, pup1, sch1, dnc1, mer1 As Integer
+
         ' Val reads the leading number from the text, so empty or non-numeric input becomes 0 and
         ' "40abc" becomes 40.
         war = Val(WarInput.Text)
