@@ -348,7 +348,7 @@ Public Class Form1
         TotalEXP.Text = FormatNumber(TotalEXP.Text, 0)
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
+    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         ' The number converts to the text "0", matching the initial text the designer gives each
         ' box.
         WarInput.Text = 0
@@ -377,12 +377,12 @@ Public Class Form1
         WarInput.Focus()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
         ' Ends the message loop started in Main, which closes the form.
         Application.Exit()
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         MessageBox.Show("Created by Sample Player, Fairy server")
     End Sub
 End Class
