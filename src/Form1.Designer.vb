@@ -64,7 +64,7 @@ Partial Class Form1
     Friend WithEvents Label22 As System.Windows.Forms.Label
     Friend WithEvents SchInput As System.Windows.Forms.TextBox
     Friend WithEvents DncInput As System.Windows.Forms.TextBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btnInfo As System.Windows.Forms.Button
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label
         Me.Label2 = New System.Windows.Forms.Label
@@ -113,7 +113,7 @@ Partial Class Form1
         Me.Label22 = New System.Windows.Forms.Label
         Me.SchInput = New System.Windows.Forms.TextBox
         Me.DncInput = New System.Windows.Forms.TextBox
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.btnInfo = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
         'Label1
@@ -470,20 +470,20 @@ Partial Class Form1
         Me.DncInput.Text = "0"
         Me.DncInput.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Button1
+        'btnInfo
         '
-        Me.Button1.Location = New System.Drawing.Point(376, 600)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(144, 40)
-        Me.Button1.TabIndex = 45
-        Me.Button1.Text = "Information"
+        Me.btnInfo.Location = New System.Drawing.Point(376, 600)
+        Me.btnInfo.Name = "btnInfo"
+        Me.btnInfo.Size = New System.Drawing.Size(144, 40)
+        Me.btnInfo.TabIndex = 45
+        Me.btnInfo.Text = "Information"
         '
         'Form1
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.BackColor = System.Drawing.SystemColors.ActiveBorder
         Me.ClientSize = New System.Drawing.Size(544, 660)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btnInfo)
         Me.Controls.Add(Me.DncInput)
         Me.Controls.Add(Me.SchInput)
         Me.Controls.Add(Me.Label22)

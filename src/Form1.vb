@@ -382,7 +382,7 @@ Public Class Form1
         Application.Exit()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub btnInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInfo.Click
         MessageBox.Show("Created by Sample Player, Fairy server")
     End Sub
 End Class

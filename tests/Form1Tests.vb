@@ -92,7 +92,7 @@ Public Class Form1Tests
                                        box.Close()
                                    End Sub
             timer.Start()
-            CType(form.Controls("Button1"), Button).PerformClick()
+            CType(form.Controls("btnInfo"), Button).PerformClick()
         End Using
         Assert.Equal("Created by Sample Player, Fairy server", message)
     End Sub
